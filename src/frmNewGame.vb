@@ -31,14 +31,14 @@ Class frmNewGame
                 Case 0
                     ToBatFirst = 0
                 Case 1
-                    ToBatFirst = TeamEnum.Home
+                    ToBatFirst = TeamEnum.Visitor
             End Select
 
             Select Case lstTossWonBy.SelectedIndex
                 Case 0
                     TossWonBy = 0
                 Case 1
-                    TossWonBy = TeamEnum.Home
+                    TossWonBy = TeamEnum.Visitor
             End Select
 
             frmScoreboard.ApplyOptions()
