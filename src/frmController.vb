@@ -240,6 +240,9 @@ Friend Class frmController
         'subscribe to events on MyGame
         AddHandler MyGame.BallDataChanged, AddressOf BallDataChanged
 
+        ' The controller is the program's main form, so recording starts once it has loaded.
+        m_SkipRecording = False
+
     End Sub
 
     Private Sub frmController_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
