@@ -10,6 +10,7 @@ Friend Module ProgramUnderTest
     Private m_oHost As Form
     Private ReadOnly m_oAnswers As New List(Of KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form)))
     Friend ReadOnly MessagesSeen As New List(Of String)
+    Private m_oAnswerFailure As Exception
 
     Friend ReadOnly Property Forms As Cricket_Scoreboard_Pro.My.MyProject.MyForms
         Get
@@ -62,6 +63,8 @@ Friend Module ProgramUnderTest
                                                  Failure = ex
                                              End Try
                                          End Sub))
+        If Failure Is Nothing Then Failure = m_oAnswerFailure
+        m_oAnswerFailure = Nothing
         If Failure IsNot Nothing Then Throw New Exception(Failure.Message, Failure)
     End Sub
 
@@ -96,7 +99,8 @@ Friend Module ProgramUnderTest
             m_oAnswers.Add(New KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form))(
                 Function(f) f.GetType().Name = "MessageBoxForm",
                 Sub(f)
-                    MessagesSeen.Add(String.Join(" ", From c As Control In f.Controls Select c.Text) & " " & f.Text)
+                    ' Mono's message box draws its text itself and keeps it in a private field.
+                    MessagesSeen.Add(String.Join(" ", From Field In f.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) Where Field.FieldType Is GetType(String) Select Field.GetValue(f)))
                     f.DialogResult = Result
                 End Sub))
         End SyncLock
@@ -111,18 +115,68 @@ Friend Module ProgramUnderTest
                 If Pending.Key Is Nothing Then Continue For
                 m_oAnswers.Remove(Pending)
             End SyncLock
-            Pending.Value.Invoke(OpenForm)
+            ' Run outside the timer's tick, which Mono does not raise again while a tick is running,
+            ' so a dialog that this answer opens can be answered too.
+            Dim Answering As Form = OpenForm
+            m_oHost.BeginInvoke(New MethodInvoker(Sub()
+                                                      Try
+                                                          Pending.Value.Invoke(Answering)
+                                                      Catch ex As Exception
+                                                          ' A failed answer closes its dialog, so the test ends instead of hanging.
+                                                          m_oAnswerFailure = ex
+                                                          SyncLock m_oAnswers
+                                                              m_oAnswers.Clear()
+                                                          End SyncLock
+                                                          Answering.Close()
+                                                      End Try
+                                                  End Sub))
         Next
     End Sub
 
     ''' <summary>
+    ''' Chooses the bowling team's player at that place in the roster as bowler, through the
+    ''' controller's Choose Bowler dialog.
+    ''' </summary>
+    Friend Sub ChooseBowler(ByVal Index As Integer)
+        Answer(Of frmCurrentBowler)(Sub(f)
+                                        f.lstPlayers.SelectedIndex = Index
+                                        f.btnOK.PerformClick()
+                                    End Sub)
+        UI(Sub() Forms.frmController.btnSetBowler.PerformClick())
+    End Sub
+
+    ''' <summary>
+    ''' Enters singles and wides in the ball entry and presses Ball Completed.
+    ''' </summary>
+    Friend Sub CompleteBall(ByVal Singles As Integer, Optional ByVal Wides As Integer = 0)
+        UI(Sub()
+               With Forms.frmController
+                   .UcBall1.nud1s.Value = Singles
+                   .UcBall1.nudWides.Value = Wides
+                   .btnNextBall.PerformClick()
+               End With
+           End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Presses a key in a control, as the keyboard would.
+    ''' </summary>
+    Friend Sub PressKey(ByVal Target As Control, ByVal Key As Keys)
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Target, {New KeyEventArgs(Key)})
+    End Sub
+
+    Friend Function CurrentHalf() As InningHalf
+        Return MyGame.CurrentBall.ParentOver.ParentHalfInning
+    End Function
+
+    ''' <summary>
     ''' Starts a new game from the sample rosters through the New Game dialog, as a user would.
     ''' </summary>
-    Friend Sub NewGame(Optional ByVal BattingFirst As Integer = 0, Optional ByVal GameName As String = "")
+    Friend Sub NewGame(Optional ByVal BattingFirst As Integer = 0, Optional ByVal GameName As String = "", Optional ByVal HomeRoster As String = Nothing)
         StartProgram()
         Answer(Of frmNewGame)(Sub(f)
                                   f.tsGameName.Text = GameName
-                                  f.rsRosterHome.RosterFile = IO.Path.Combine(RosterFolder, "Home.xml")
+                                  f.rsRosterHome.RosterFile = If(HomeRoster, IO.Path.Combine(RosterFolder, "Home.xml"))
                                   f.rsRosterVisitor.RosterFile = IO.Path.Combine(RosterFolder, "Visitor.xml")
                                   f.lstBattingFirst.SelectedIndex = BattingFirst
                                   f.btnOk.PerformClick()
