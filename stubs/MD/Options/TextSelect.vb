@@ -26,6 +26,8 @@ Namespace Options
 
         Public Overrides Property Text As String
             Get
+                ' The base constructor reads Text before the box is made.
+                If txtText Is Nothing Then Return ""
                 Return txtText.Text
             End Get
             Set(ByVal value As String)
