@@ -1,4 +1,8 @@
+''' <summary>
+''' The scoring player's list, offering the batting team's players not out.
+''' </summary>
 Friend Class frmCurrentBatsman
+    Inherits frmScoringPlayer
 
     ''' <summary>
     ''' Lists the batting team's players not out in this half inning. OK with a player picked
@@ -6,15 +10,7 @@ Friend Class frmCurrentBatsman
     ''' </summary>
     Friend Function SetCurrentBatsman(ByVal Ball As Ball, ByVal OwnerForm As Form) As Player
         Dim NotOut As Roster = Ball.ParentOver.ParentHalfInning.BattingTeamNonWickets()
-
-        lstPlayers.Items.Clear()
-        For Index As Integer = 0 To NotOut.PlayerCount - 1
-            lstPlayers.Items.Add(NotOut.Player(Index).Number & " - " & NotOut.Player(Index).Name)
-        Next
-
-        If Me.ShowDialog(OwnerForm) = Windows.Forms.DialogResult.OK And lstPlayers.SelectedIndex <> -1 Then
-            Return NotOut.Player(lstPlayers.SelectedIndex)
-        End If
-        Return Nothing
+        Me.Text = "Choose Batsman"
+        Return NotOut.PlayerByNumber(GetScoringPlayer(NotOut, OwnerForm))
     End Function
 End Class

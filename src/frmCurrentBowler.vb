@@ -1,4 +1,8 @@
+''' <summary>
+''' The scoring player's list, offering the bowling team.
+''' </summary>
 Friend Class frmCurrentBowler
+    Inherits frmScoringPlayer
 
     ''' <summary>
     ''' Lists the bowling team in roster order. OK with a player picked returns that player;
@@ -6,15 +10,7 @@ Friend Class frmCurrentBowler
     ''' </summary>
     Friend Function SetCurrentBowler(ByVal Ball As Ball, ByVal OwnerForm As Form) As Player
         Dim BowlingRoster As Roster = Ball.ParentOver.ParentHalfInning.BowlingTeamRoster()
-
-        lstPlayers.Items.Clear()
-        For Index As Integer = 0 To BowlingRoster.PlayerCount - 1
-            lstPlayers.Items.Add(BowlingRoster.Player(Index).Number & " - " & BowlingRoster.Player(Index).Name)
-        Next
-
-        If Me.ShowDialog(OwnerForm) = Windows.Forms.DialogResult.OK And lstPlayers.SelectedIndex <> -1 Then
-            Return BowlingRoster.Player(lstPlayers.SelectedIndex)
-        End If
-        Return Nothing
+        Me.Text = "Choose Bowler"
+        Return BowlingRoster.PlayerByNumber(GetScoringPlayer(BowlingRoster, OwnerForm))
     End Function
 End Class
