@@ -245,8 +245,12 @@ Public Class JobTests
     <Fact>
     Public Sub SmallScreensShowFiguresOfTheSavedBalls()
         StartProgram()
-        UI(Sub() SBOptions.Text("DisplayScreen") = CStr(frmScoreboard.DisplayScreenEnum.SmallLandscape))
         NewGame()
+        UI(Sub()
+               SBOptions.Text("DisplayScreen") = CStr(frmScoreboard.DisplayScreenEnum.SmallLandscape)
+               Forms.frmController.ApplyOptions()
+               Assert.Equal(RosterHome.Player(0).Name, Forms.frmSB128x64.lblBatsmanPlayer1Name.TextFull)
+           End Sub)
         ChooseBowler(0)
         UI(Sub() Forms.frmController.UcBall1.btn4.PerformClick())
         Answer(Of frmBatsmanOut)(Sub(f)

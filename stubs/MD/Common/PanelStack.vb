@@ -27,15 +27,14 @@ Namespace Common
         End Property
 
         ''' <summary>
-        ''' The panel on show. Setting the panel already on show changes nothing and raises no
-        ''' event.
+        ''' The panel on show. Every set raises CurrentPanelChanging, the panel already on show
+        ''' too, so that its owner can refresh what the panel shows.
         ''' </summary>
         Public Property CurrentPanel() As PanelStackPanel
             Get
                 Return m_CurrentPanel
             End Get
             Set(ByVal value As PanelStackPanel)
-                If value Is m_CurrentPanel Then Exit Property
                 RaiseEvent CurrentPanelChanging(m_CurrentPanel, value)
                 m_CurrentPanel = value
                 ShowCurrentPanel()
