@@ -86,10 +86,9 @@ Friend Class frmBallBowled
     End Sub
 
     Private Sub btnBatsmanOut_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnBatsmanOut.Click
-        Dim NewWkt As XMLClasses.Wicket = frmController.WicketPlayer()
+        Dim NewWkt As XMLClasses.Wicket = frmBatsmanOut.AddWicket(mBall, Me)
         ' A Nothing result adds no wicket.
         If Not IsNothing(NewWkt) Then
-            mBall.Wickets.Add(NewWkt)
             RefreshWickets()
         End If
     End Sub

@@ -682,6 +682,17 @@ Friend Class frmController
 
         End With
 
+        ' The players are shown from the current ball's half inning, so an undo back into an
+        ' earlier half shows its players again.
+        With MyGame.CurrentBall.ParentOver.ParentHalfInning
+            Me.txtBatsmanFacing.Text = If(IsNothing(.BatsmanCurrent), "N/A", .BatsmanCurrent.Name)
+            Me.txtBatsmanRunning.Text = If(IsNothing(.BatsmanPrevious), "N/A", .BatsmanPrevious.Name)
+            Me.txtBowlerCurrent.Text = If(IsNothing(.BowlerCurrent), "N/A", .BowlerCurrent.Name)
+            Me.txtBowlerPrevious.Text = If(IsNothing(.BowlerPrevious), "N/A", .BowlerPrevious.Name)
+            Me.lblBatsmanFacingWicketed.Visible = .BatsmanCurrentWicketed
+            Me.lblBatsmanRunningWicketed.Visible = .BatsmanPreviousWicketed
+        End With
+
     End Sub
     Private Sub UcBall1_ScoreChanged() Handles UcBall1.ScoreChanged
         With UcBall1

@@ -184,6 +184,21 @@ Public Class JobTests
                    Assert.Equal("1", .txtBall.Text)
                    ' The undone ball is back in the entry, ready to be completed again.
                    Assert.Equal(4L, .UcBall1.Score1s)
+                   .btnNextBall.PerformClick()
+               End With
+           End Sub)
+        ' Undoing back across a switch of batting team shows the home team's players again.
+        Dim HomePlayers As String() = UI(Function() {Forms.frmController.txtBatsmanFacing.Text, Forms.frmController.txtBatsmanRunning.Text, Forms.frmController.txtBowlerCurrent.Text})
+        UI(Sub() Forms.frmController.btnSwitchBattingTeam.PerformClick())
+        ChooseBowler(1)
+        CompleteBall(2)
+        UI(Sub()
+               With Forms.frmController
+                   .btnUndoLastEvent.PerformClick()
+                   .btnUndoLastEvent.PerformClick()
+                   Assert.Equal("Home Team", .txtBattingTeam.Text)
+                   Assert.Equal(HomePlayers, {.txtBatsmanFacing.Text, .txtBatsmanRunning.Text, .txtBowlerCurrent.Text})
+                   Assert.Equal("N/A", .txtBowlerPrevious.Text)
                End With
            End Sub)
     End Sub
@@ -196,7 +211,12 @@ Public Class JobTests
         CompleteBall(1)
         Answer(Of frmBallBowled)(Sub(f)
                                      f.UcBall1.nud1s.Value = 6
+                                     f.btnBatsmanOut.PerformClick()
                                      f.btnSave.PerformClick()
+                                 End Sub)
+        Answer(Of frmBatsmanOut)(Sub(f)
+                                     f.lstBatsman.SelectedIndex = 0
+                                     f.btnOK.PerformClick()
                                  End Sub)
         UI(Sub()
                With Forms.frmController
@@ -205,7 +225,15 @@ Public Class JobTests
                    OnCellContentClick.Invoke(.dgvTrans, {New DataGridViewCellEventArgs(.dgvTrans.Columns("Edit").Index, 0)})
                    Assert.Equal("6", CStr(.dgvTrans.Rows(0).Cells("Score").Value))
                    Assert.Equal("7", .txtScoreHome.Text)
+                   ' The wicket is the edited ball's alone, not the one being entered.
+                   Assert.Equal("1", CStr(.dgvTrans.Rows(0).Cells("Wickets").Value))
+                   Assert.False(.lblBatsmanFacingWicketed.Visible)
                End With
+           End Sub)
+        CompleteBall(0)
+        UI(Sub()
+               Assert.Equal("0", CStr(Forms.frmController.dgvTrans.Rows(2).Cells("Wickets").Value))
+               Assert.Equal(1L, WicketsScoreAndOvers.CreateFromCurrentGame().WicketsForCurrentInningHalf)
            End Sub)
     End Sub
 
