@@ -402,7 +402,7 @@ Friend Class XMLClasses
         End Function
 
         Friend Function Extras() As Boolean
-            Extras = NoBalls And Wides And LegByes And Byes
+            Extras = NoBalls Or Wides Or LegByes Or Byes
         End Function
 
         Friend Function UseInCalc() As Boolean
