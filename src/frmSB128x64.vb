@@ -68,9 +68,9 @@ Friend Class frmSB128x64
                 If HalfInning.BattingTeam = modScoreboard.MyGame.CurrentBall.ParentOver.ParentHalfInning.BattingTeam Then
                     For Each Over As XMLClasses.Over In HalfInning.Overs
                         For Each Ball As XMLClasses.Ball In Over.Balls
-                            ' Player numbers are compared as strings. A ball counts only when
-                            ' UseInCalc is set.
-                            If (Ball.BatsmanPlayerNumber = Player1) And Ball.UseInCalc Then
+                            ' Player numbers are compared as strings; an empty one (no batsman)
+                            ' matches no ball. A ball counts only when UseInCalc is set.
+                            If ((Player1 <> "") AndAlso (Ball.BatsmanPlayerNumber = Player1)) And Ball.UseInCalc Then
                                 ' A wide does not count as a ball faced, but any runs off the bat
                                 ' on it are still added to the score.
                                 If Ball.Wides = 0 Then
@@ -80,7 +80,7 @@ Friend Class frmSB128x64
                                 ' extras are not.
                                 Player1Score += Ball.Score6s4s1s
                             End If
-                            If (Ball.BatsmanPlayerNumber = Player2) And Ball.UseInCalc Then
+                            If ((Player2 <> "") AndAlso (Ball.BatsmanPlayerNumber = Player2)) And Ball.UseInCalc Then
                                 If Ball.Wides = 0 Then
                                     Player2BallsFaced += 1
                                 End If

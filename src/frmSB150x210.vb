@@ -61,11 +61,11 @@ Friend Class frmSB150x210
                     For Each oOver In oInningHalf.Overs
                         For Each oBall In oOver.Balls
                             ' Balls not flagged UseInCalc never count toward a batsman's runs.
-                            If ((oBall.BatsmanPlayerNumber = oBatsmanPlayer1Number) And (oBall.UseInCalc = True)) Then
+                            If (((oBatsmanPlayer1Number <> "") AndAlso (oBall.BatsmanPlayerNumber = oBatsmanPlayer1Number)) And (oBall.UseInCalc = True)) Then
                                 If oBall.Wides = 0 Then lBatsmanPlayer1Balls += 1
                                 lBatsmanPlayer1Score += oBall.Score6s4s1s()
                             End If
-                            If ((oBall.BatsmanPlayerNumber = oBatsmanPlayer2Number) And (oBall.UseInCalc = True)) Then
+                            If (((oBatsmanPlayer2Number <> "") AndAlso (oBall.BatsmanPlayerNumber = oBatsmanPlayer2Number)) And (oBall.UseInCalc = True)) Then
                                 If oBall.Wides = 0 Then lBatsmanPlayer2Balls += 1
                                 lBatsmanPlayer2Score += oBall.Score6s4s1s()
                             End If
