@@ -580,7 +580,7 @@ Friend Class frmController
         End If
 
         'now update the buttons which rely on game existing
-        If Not IsNothing(MyGame) Then
+        If Not IsNothing(MyGame) And Not IsNothing(MyGame.CurrentBall) Then
             btnSwitchBatsman.Enabled = True
             btnSwitchBowler.Enabled = True
             ' Next Inning and Switch Batting Team follow the game's own rules, not just whether a

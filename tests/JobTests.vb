@@ -6,6 +6,8 @@ Public Class JobTests
     <Fact>
     Public Sub NewGameStartsFromTheRostersAndRefusesAMissingOne()
         StartProgram()
+        ' No game yet, as at the first start.
+        UI(Sub() MyGame.CurrentBall = Nothing)
         Answer(Of frmNewGame)(Sub(f)
                                   f.rsRosterHome.RosterFile = IO.Path.Combine(RosterFolder, "Missing.xml")
                                   f.rsRosterVisitor.RosterFile = IO.Path.Combine(RosterFolder, "Visitor.xml")
@@ -16,6 +18,10 @@ Public Class JobTests
                               End Sub)
         UI(Sub() Forms.frmController.NewGameWithPrompt())
         Assert.Contains("Please choose a home roster.", MessagesSeen.Last())
+        UI(Sub()
+               Forms.frmController.btnSwitchBattingTeam.PerformClick()
+               Assert.False(Forms.frmController.btnSwitchBattingTeam.Enabled)
+           End Sub)
 
         NewGame(BattingFirst:=1)
         UI(Sub()
