@@ -1011,8 +1011,8 @@ Friend Class XMLClasses
             Else
                 ' The first half of an inning steps back into the previous inning, which removes
                 ' the current inning in turn.
-                Dim PreviousIningNumber As Inning = ParentInning.PreviousInning
-                PreviousInningHalf = PreviousIningNumber.InningHalfs.Item(PreviousIningNumber.InningHalfs.Count - 1)
+                Dim MyPreviousInning As Inning = ParentInning.PreviousInning
+                PreviousInningHalf = MyPreviousInning.InningHalfs.Item(MyPreviousInning.InningHalfs.Count - 1)
             End If
 
             ' Side effect: this half inning is removed by index, so HalfInningNumber (1-based)

@@ -27,14 +27,14 @@ Friend Class frmBallBowled
     End Function
 
     Private Sub RefreshWickets()
-        Dim BattingCaptain As XMLClasses.Player
+        Dim BatsmanOut As XMLClasses.Player
         If mBall.Wickets.Count > 0 Then
             btnWicket1Remove.Enabled = True
-            BattingCaptain = mBall.ParentOver _
+            BatsmanOut = mBall.ParentOver _
                             .ParentHalfInning _
                             .BattingTeamRoster() _
                             .PlayerByNumber(mBall.Wickets(0).BatsmanOutPlayerNumber)
-            txtBatsman1.Text = BattingCaptain.Name
+            txtBatsman1.Text = BatsmanOut.Name
         Else
             btnWicket1Remove.Enabled = False
             txtBatsman1.Text = "N/A"
@@ -42,11 +42,11 @@ Friend Class frmBallBowled
 
         If mBall.Wickets.Count > 1 Then
             btnWicket2Remove.Enabled = True
-            BattingCaptain = mBall.ParentOver _
+            BatsmanOut = mBall.ParentOver _
                             .ParentHalfInning _
                             .BattingTeamRoster() _
                             .PlayerByNumber(mBall.Wickets(1).BatsmanOutPlayerNumber)
-            txtBatsman2.Text = BattingCaptain.Name
+            txtBatsman2.Text = BatsmanOut.Name
         Else
             btnWicket2Remove.Enabled = False
             txtBatsman2.Text = "N/A"

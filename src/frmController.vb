@@ -631,7 +631,7 @@ Friend Class frmController
 
     End Sub
 
-    Private Sub TextBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTeamNameVisitor.TextChanged
+    Private Sub txtTeamNameVisitor_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTeamNameVisitor.TextChanged
 
     End Sub
 

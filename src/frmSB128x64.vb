@@ -106,18 +106,18 @@ Friend Class frmSB128x64
     Friend Sub UpdateBowlingScreen()
         Me.lblBowlerPeriod.Text = modScoreboard.MyGame.InningCountText()
         Me.lblBowlerTeamName.TextFull = modScoreboard.MyGame.BowlingTeamName()
-        Dim Player1Name As String = ""
+        Dim Player1Number As String = ""
 
         If IsNothing(modScoreboard.MyGame.CurrentBall.ParentOver.ParentHalfInning.BowlerCurrent) = False Then
             Me.lblBowlerPlayer1Name.TextFull = modScoreboard.MyGame.CurrentBall.ParentOver.ParentHalfInning.BowlerCurrent.Name
-            Player1Name = modScoreboard.MyGame.CurrentBall.ParentOver.ParentHalfInning.BowlerCurrent.Number
+            Player1Number = modScoreboard.MyGame.CurrentBall.ParentOver.ParentHalfInning.BowlerCurrent.Number
         Else
             Me.lblBowlerPlayer1Name.TextFull = "N/A"
         End If
 
-        Dim Player2Name As String = ""
+        Dim Player2Number As String = ""
         If IsNothing(modScoreboard.MyGame.CurrentBall.ParentOver.ParentHalfInning.BowlerPrevious) = False Then
-            Player2Name = modScoreboard.MyGame.CurrentBall.ParentOver.ParentHalfInning.BowlerPrevious.Number
+            Player2Number = modScoreboard.MyGame.CurrentBall.ParentOver.ParentHalfInning.BowlerPrevious.Number
             Me.lblBowlerPlayer2Name.TextFull = modScoreboard.MyGame.CurrentBall.ParentOver.ParentHalfInning.BowlerPrevious.Name
 
         Else
@@ -126,10 +126,10 @@ Friend Class frmSB128x64
 
         Dim Player1Wickets As Long = 0
         Dim Player2Wickets As Long = 0
-        Dim Player1ScoreWide As Long = 0
-        Dim Player2ScoreWide As Long = 0
-        Dim Player1Wides As Long = 0
-        Dim Player2Wides As Long = 0
+        Dim Player1Runs As Long = 0
+        Dim Player2Runs As Long = 0
+        Dim Player1Balls As Long = 0
+        Dim Player2Balls As Long = 0
 
         ' Unlike the batting screen, this walks every inning of the game, so bowler figures cover
         ' all innings against the current batting team.
@@ -138,38 +138,38 @@ Friend Class frmSB128x64
                 If InningHalf.BattingTeam = modScoreboard.MyGame.CurrentBall.ParentOver.ParentHalfInning.BattingTeam Then
                     For Each Over As XMLClasses.Over In InningHalf.Overs
                         For Each Ball As XMLClasses.Ball In Over.Balls
-                            ' An empty Player1Name means no current bowler; the check stops balls
+                            ' An empty Player1Number means no current bowler; the check stops balls
                             ' with a blank bowler number from being counted.
-                            If ((Player1Name <> "") AndAlso (Ball.BowlerPlayerNumber = Player1Name)) And Ball.UseInCalc Then
+                            If ((Player1Number <> "") AndAlso (Ball.BowlerPlayerNumber = Player1Number)) And Ball.UseInCalc Then
                                 ' Runs conceded include no-balls and wides on top of runs off the
                                 ' bat. For example, 4 off the bat plus 1 no-ball counts as 5.
-                                Player1ScoreWide += Ball.Score6s4s1s + Ball.NoBalls + Ball.Wides
-                                ' Player1Wides counts legal deliveries only: balls with neither a
+                                Player1Runs += Ball.Score6s4s1s + Ball.NoBalls + Ball.Wides
+                                ' Player1Balls counts legal deliveries only: balls with neither a
                                 ' no-ball nor a wide. That count feeds BallsToOvers.
                                 If (Ball.NoBalls = 0) And (Ball.Wides = 0) Then
-                                    Player1Wides += 1
+                                    Player1Balls += 1
                                 End If
                             End If
-                            If ((Player2Name <> "") AndAlso (Ball.BowlerPlayerNumber = Player2Name)) And Ball.UseInCalc Then
-                                Player2ScoreWide += Ball.Score6s4s1s + Ball.NoBalls + Ball.Wides
+                            If ((Player2Number <> "") AndAlso (Ball.BowlerPlayerNumber = Player2Number)) And Ball.UseInCalc Then
+                                Player2Runs += Ball.Score6s4s1s + Ball.NoBalls + Ball.Wides
                                 If (Ball.NoBalls = 0) And (Ball.Wides = 0) Then
-                                    Player2Wides += 1
+                                    Player2Balls += 1
                                 End If
                             End If
 
                             'wickets
-                            If Player1Name <> "" Then
+                            If Player1Number <> "" Then
                                 For Each Wicket As XMLClasses.Wicket In Ball.Wickets
                                     ' Run-outs are not credited to the bowler. Each wicket is
                                     ' matched through its ParentBall's bowler number.
-                                    If (Wicket.ParentBall.BowlerPlayerNumber = Player1Name) And Ball.UseInCalc And Wicket.HowOut <> XMLClasses.HowOutEnum.RunOut Then
+                                    If (Wicket.ParentBall.BowlerPlayerNumber = Player1Number) And Ball.UseInCalc And Wicket.HowOut <> XMLClasses.HowOutEnum.RunOut Then
                                         Player1Wickets += 1
                                     End If
                                 Next
                             End If
-                            If Player2Name <> "" Then
+                            If Player2Number <> "" Then
                                 For Each Wicket As XMLClasses.Wicket In Ball.Wickets
-                                    If (Wicket.ParentBall.BowlerPlayerNumber = Player2Name) And Ball.UseInCalc And Wicket.HowOut <> XMLClasses.HowOutEnum.RunOut Then
+                                    If (Wicket.ParentBall.BowlerPlayerNumber = Player2Number) And Ball.UseInCalc And Wicket.HowOut <> XMLClasses.HowOutEnum.RunOut Then
                                         Player2Wickets += 1
                                     End If
                                 Next
@@ -180,11 +180,11 @@ Friend Class frmSB128x64
             Next
         Next
 
-        Me.lblBowlerPlayer1WicketsToPoints.Text = Player1Wickets & "/ " & Player1ScoreWide
-        Me.lblBowlerPlayer2WicketsToPoints.Text = Player2Wickets & "/ " & Player2ScoreWide
+        Me.lblBowlerPlayer1WicketsToPoints.Text = Player1Wickets & "/ " & Player1Runs
+        Me.lblBowlerPlayer2WicketsToPoints.Text = Player2Wickets & "/ " & Player2Runs
         ' The ball count is converted to an overs figure for display.
-        Me.lblBowlerPlayer1Overs.Text = modScoreboard.BallsToOvers(Player1Wides)
-        Me.lblBowlerPlayer2Overs.Text = modScoreboard.BallsToOvers(Player2Wides)
+        Me.lblBowlerPlayer1Overs.Text = modScoreboard.BallsToOvers(Player1Balls)
+        Me.lblBowlerPlayer2Overs.Text = modScoreboard.BallsToOvers(Player2Balls)
 
 
         Dim WicketsScoreAndOvers As WicketsScoreAndOvers = WicketsScoreAndOvers.CreateFromCurrentGame

@@ -90,21 +90,21 @@ Friend Class frmSB150x210
         lblBowlerTeamName.TextFull = MyGame.BowlingTeamName
 
         'Bowler Names
-        Dim oBowlerPlayer1Stub, oBowlerPlayer2Stub As String
+        Dim oBowlerPlayer1Number, oBowlerPlayer2Number As String
         Dim lBowlerPlayer1Wickets, lBowlerPlayer2Wickets As Long
         Dim lBowlerPlayer1WicketsToPoints, lBowlerPlayer2WicketsToPoints As Long
         Dim lBowlerPlayer1Balls, lBowlerPlayer2Balls As Long
-        oBowlerPlayer1Stub = ""
-        oBowlerPlayer2Stub = ""
+        oBowlerPlayer1Number = ""
+        oBowlerPlayer2Number = ""
         If Not IsNothing(MyGame.CurrentBall.ParentOver.ParentHalfInning.BowlerCurrent) Then
             lblBowlerPlayer1Name.TextFull = MyGame.CurrentBall.ParentOver.ParentHalfInning.BowlerCurrent.Name
-            oBowlerPlayer1Stub = MyGame.CurrentBall.ParentOver.ParentHalfInning.BowlerCurrent.Number
+            oBowlerPlayer1Number = MyGame.CurrentBall.ParentOver.ParentHalfInning.BowlerCurrent.Number
         Else
             lblBowlerPlayer1Name.TextFull = "N/A"
         End If
 
         If Not IsNothing(MyGame.CurrentBall.ParentOver.ParentHalfInning.BowlerPrevious) Then
-            oBowlerPlayer2Stub = MyGame.CurrentBall.ParentOver.ParentHalfInning.BowlerPrevious.Number
+            oBowlerPlayer2Number = MyGame.CurrentBall.ParentOver.ParentHalfInning.BowlerPrevious.Number
             lblBowlerPlayer2Name.TextFull = MyGame.CurrentBall.ParentOver.ParentHalfInning.BowlerPrevious.Name
         Else
             lblBowlerPlayer2Name.TextFull = "N/A"
@@ -117,30 +117,30 @@ Friend Class frmSB150x210
                 If oInningHalf.BattingTeam = MyGame.CurrentBall.ParentOver.ParentHalfInning.BattingTeam Then
                     For Each oOver In oInningHalf.Overs
                         For Each oBall In oOver.Balls
-                            ' The empty-stub check stops balls with no bowler number from matching
+                            ' The empty-number check stops balls with no bowler number from matching
                             ' a bowler who is absent.
-                            If (((oBowlerPlayer1Stub <> "") AndAlso (oBall.BowlerPlayerNumber = oBowlerPlayer1Stub)) And (oBall.UseInCalc = True)) Then
+                            If (((oBowlerPlayer1Number <> "") AndAlso (oBall.BowlerPlayerNumber = oBowlerPlayer1Number)) And (oBall.UseInCalc = True)) Then
                                 ' Runs conceded include no-balls and wides. A ball with
                                 ' Score6s4s1s 2 and NoBalls 1 adds 3.
                                 lBowlerPlayer1WicketsToPoints += oBall.Score6s4s1s + oBall.NoBalls + oBall.Wides
                                 If ((oBall.NoBalls = 0) And (oBall.Wides = 0)) Then lBowlerPlayer1Balls += 1
                             End If
-                            If (((oBowlerPlayer2Stub <> "") AndAlso (oBall.BowlerPlayerNumber = oBowlerPlayer2Stub)) And (oBall.UseInCalc = True)) Then
+                            If (((oBowlerPlayer2Number <> "") AndAlso (oBall.BowlerPlayerNumber = oBowlerPlayer2Number)) And (oBall.UseInCalc = True)) Then
                                 lBowlerPlayer2WicketsToPoints += oBall.Score6s4s1s + oBall.NoBalls + oBall.Wides
                                 If ((oBall.NoBalls = 0) And (oBall.Wides = 0)) Then lBowlerPlayer2Balls += 1
                             End If
-                            If (oBowlerPlayer1Stub <> "") Then
+                            If (oBowlerPlayer1Number <> "") Then
                                 For Each oWicket In oBall.Wickets
                                     ' Run outs are not credited to the bowler, and the bowler is
                                     ' taken from the wicket's own ball.
-                                    If ((oWicket.ParentBall.BowlerPlayerNumber = oBowlerPlayer1Stub) And (oBall.UseInCalc = True)) And (oWicket.HowOut <> XMLClasses.HowOutEnum.RunOut) Then
+                                    If ((oWicket.ParentBall.BowlerPlayerNumber = oBowlerPlayer1Number) And (oBall.UseInCalc = True)) And (oWicket.HowOut <> XMLClasses.HowOutEnum.RunOut) Then
                                         lBowlerPlayer1Wickets += 1
                                     End If
                                 Next
                             End If
-                            If (oBowlerPlayer2Stub <> "") Then
+                            If (oBowlerPlayer2Number <> "") Then
                                 For Each oWicket In oBall.Wickets
-                                    If ((oWicket.ParentBall.BowlerPlayerNumber = oBowlerPlayer2Stub) And (oBall.UseInCalc = True)) And (oWicket.HowOut <> XMLClasses.HowOutEnum.RunOut) Then
+                                    If ((oWicket.ParentBall.BowlerPlayerNumber = oBowlerPlayer2Number) And (oBall.UseInCalc = True)) And (oWicket.HowOut <> XMLClasses.HowOutEnum.RunOut) Then
                                         lBowlerPlayer2Wickets += 1
                                     End If
                                 Next
