@@ -134,11 +134,11 @@ Friend Class XMLClasses
             Me.TossWonBy = TossWonBy
 
             'reset screen
-            frmController.txtTeamNameHome.Text = (TeamNameH)
-            frmController.txtTeamNameVisitor.Text = (TeamNameV)
+            frmController.txtTeamNameHome.Text = TeamNameH
+            frmController.txtTeamNameVisitor.Text = TeamNameV
 
-            frmController.txtScoreHome.Text = ("0")
-            frmController.txtScoreVisitor.Text = ("0")
+            frmController.txtScoreHome.Text = "0"
+            frmController.txtScoreVisitor.Text = "0"
 
             'start first innings
             AddInning()
@@ -902,8 +902,7 @@ Friend Class XMLClasses
             Dim MyWicketsAvailable = BattingTeamNonWicketsNotBatting()
 
             If MyWicketsAvailable.PlayerCount > 0 Then
-                Dim newBatsman = MyWicketsAvailable.Player(0)
-                Return newBatsman
+                Return MyWicketsAvailable.Player(0)
             Else
                 Return Nothing
             End If
@@ -948,8 +947,6 @@ Friend Class XMLClasses
         ''' bat again.
         ''' </summary>
         Private Function PlayerWicketed(ByVal Player As Player) As Boolean
-            Dim found = False
-
             For Each Over In Overs
                 For Each Ball In Over.Balls
                     For Each Wicket In Ball.Wickets
@@ -960,7 +957,7 @@ Friend Class XMLClasses
                 Next
             Next
 
-            Return found
+            Return False
         End Function
 
         Friend Function BattingTeamRoster() As Roster

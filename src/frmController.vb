@@ -133,7 +133,7 @@ Friend Class frmController
         End If
 
         'media 
-        m_oStretch = New Stretch(CType(Me, Control), Nothing)
+        m_oStretch = New Stretch(Me, Nothing)
         ' Form properties are recorded once, before any stretching. SizeChanged does nothing until
         ' m_oStretch exists, so resize events raised earlier in loading are ignored.
         m_oStretch.RecordProps()   'record form props to be stretched from 
@@ -179,7 +179,7 @@ Friend Class frmController
         SBOptions.SoundAdd("Buzzer", My.Application.Info.DirectoryPath & "\BuzzerLoop.wav")
 
         SBOptions.TextAdd("RecordActions", "0")
-        SBOptions.TextAdd("SaveWindowState", CStr(1))
+        SBOptions.TextAdd("SaveWindowState", "1")
         SBOptions.TextAdd("RecordActionsFolder", My.Computer.FileSystem.SpecialDirectories.MyDocuments)
         SBOptions.TextAdd("GameName", "")
 
@@ -188,7 +188,7 @@ Friend Class frmController
 
         SBOptions.TextAdd("ScrollingTextFontName", "Microsoft Sans Serif")
         SBOptions.TextAdd("ScrollingTextFontStyle", CStr(FontStyle.Regular))
-        SBOptions.TextAdd("ScrollingTextSpeedDelay", CStr(40))
+        SBOptions.TextAdd("ScrollingTextSpeedDelay", "40")
 
         SBOptions.TextAdd("SlideShowPath", "")
         SBOptions.TextAdd("DisplayScreen", CStr(frmScoreboard.DisplayScreenEnum.None))
@@ -276,10 +276,6 @@ Friend Class frmController
     Friend Sub NewGame()
 
         'reset certain objects
-        Dim SkipRecording As Boolean = Me.m_SkipRecording
-        Me.m_SkipRecording = True
-        Me.m_SkipRecording = SkipRecording
-
         IncrementPeriodUponCKey = False
 
         ' LogAction writes this only when recording is active, so with recording off the game date
@@ -723,8 +719,7 @@ Friend Class frmController
             ' Innings(1). Over and ball numbers are used directly as keys. The grid strings are
             ' converted to numbers implicitly.
             Dim EditBall As Ball = frmBallBowled.EditBall(MyGame.Innings(InningNumber - 1).InningByTeamName(BattingTeamName).Overs(OverNumber).Balls(BallNumber), Me)
-            Dim RowToUpdate As DataGridViewRow = dgvTrans.Rows(e.RowIndex)
-            With RowToUpdate
+            With dgvTrans.Rows(e.RowIndex)
                 ' The row is rewritten from the edited ball, so the displayed score and wicket
                 ' count follow any change made in the dialog.
                 .Cells("Inning").Value = EditBall.ParentOver.ParentHalfInning.ParentInning.InningNumber
@@ -735,7 +730,6 @@ Friend Class frmController
                 .Cells("Score").Value = EditBall.BattingTeamPoints
                 .Cells("Edit").Value = "Edit"
             End With
-            RowToUpdate = Nothing
 
         End If
     End Sub

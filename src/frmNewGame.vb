@@ -141,7 +141,6 @@ Class frmNewGame
     End Sub
 
     Private Sub tsGameName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tsGameName.KeyPress
-        Static Invalid As String = ""
         ' Keys that Windows forbids in file names are swallowed here. Text that is pasted in does
         ' not pass through this check.
         If "\/:*?<>|""".Contains(e.KeyChar) = True Then e.Handled = True

@@ -287,9 +287,8 @@ Friend Class frmSB128x64
         ' Saved position and size are stored under cWindowName and only restored when
         ' SaveWindowState is on.
         m_oWindowState = New MD.Common.WindowState("Cricket Scoreboard Pro", cWindowName, Me)
-        Dim bResult As Boolean = False
         If modScoreboard.SaveWindowState Then
-            bResult = m_oWindowState.Load
+            m_oWindowState.Load()
         End If
     End Sub
 

@@ -236,8 +236,7 @@ Friend Class frmSB150x210
         ' Window state is restored in Shown, once the form exists on screen, and only when saving
         ' window state is enabled.
         m_oWindowState = New MD.Common.WindowState("Cricket Scoreboard Pro", cWindowName, Me)
-        Dim bLoadedState As Boolean = False
-        If SaveWindowState() Then bLoadedState = m_oWindowState.Load()
+        If SaveWindowState() Then m_oWindowState.Load()
     End Sub
 
     Friend Sub UpdateTimeOfDay()

@@ -204,7 +204,7 @@ Friend Class frmScoreboard
         ' Inverts the setting so a higher option value scrolls faster. For example, with a maximum
         ' of 200 and a setting of 50 the delay is 170, and the setting equal to the maximum gives
         ' the smallest delay, 20.
-        iSpeed = CType(frmController.nudScrollingTextSpeedDelay.Maximum - SBOptions.Text("ScrollingTextSpeedDelay") + 20, Long)
+        iSpeed = frmController.nudScrollingTextSpeedDelay.Maximum - SBOptions.Text("ScrollingTextSpeedDelay") + 20
         frmSB128x64.SetScrollingTextSetSpeedDelay(iSpeed)
         frmSB150x210.SetScrollingTextSetSpeedDelay(iSpeed)
     End Sub
