@@ -183,7 +183,7 @@ Friend Class XMLClasses
             ' Nothing entered on the ball (no points, no wickets) lets the caller go on without
             ' asking.
             If (CurrentBall.BattingTeamPoints > 0 Or CurrentBall.Wickets.Count > 0) Then
-                Select Case MsgBox("Do you want to " & ButtonTextPressed & " without saving the score and/or wickets?" & vbNewLine & vbNewLine & "To save click 'No', then click 'Ball Completed'", MsgBoxStyle.OkCancel + MsgBoxStyle.AbortRetryIgnore + MsgBoxStyle.DefaultButton2) 'vbOKOnly //DefaultButton2 (No) is set as default. 'vbInformation
+                Select Case MsgBox("Do you want to " & ButtonTextPressed & " without saving the score and/or wickets?" & vbNewLine & vbNewLine & "To save click 'No', then click 'Ball Completed'", MsgBoxStyle.YesNoCancel + MsgBoxStyle.DefaultButton2) 'vbOKOnly //DefaultButton2 (No) is set as default. 'vbInformation
                     Case DialogResult.Yes
                         'Yes pressed, do differnt options here
                         Return True

@@ -29,14 +29,14 @@ Class frmNewGame
 
             Select Case lstBattingFirst.SelectedIndex
                 Case 0
-                    ToBatFirst = 0
+                    ToBatFirst = TeamEnum.Home
                 Case 1
                     ToBatFirst = TeamEnum.Visitor
             End Select
 
             Select Case lstTossWonBy.SelectedIndex
                 Case 0
-                    TossWonBy = 0
+                    TossWonBy = TeamEnum.Home
                 Case 1
                     TossWonBy = TeamEnum.Visitor
             End Select

@@ -205,14 +205,14 @@ Friend Class frmOptions
     End Sub
 
     ''' <summary>
-    ''' The 0 and 1 must stay in step with GetDisplayScreenFromValue. A switch fires both handlers,
-    ''' and both write the same final value.
+    ''' Stores the screen's DisplayScreenEnum number, as GetDisplayScreenFromValue reads it. A switch
+    ''' fires both handlers, and both write the same final value.
     ''' </summary>
     Private Sub UpdateDisplayScreen()
         If rdbDisplayScreenSmallLandscape.Checked Then
-            PageOptionStore.Text("DisplayScreen") = CStr(0)
+            PageOptionStore.Text("DisplayScreen") = CStr(DisplayScreenEnum.SmallLandscape)
         ElseIf rdbDisplayScreenSmallPortrait.Checked Then
-            PageOptionStore.Text("DisplayScreen") = CStr(1)
+            PageOptionStore.Text("DisplayScreen") = CStr(DisplayScreenEnum.SmallPortrait)
         End If
     End Sub
 
